@@ -602,11 +602,10 @@ Public Class Form2
 
 
     ''' <summary>
-    ''' This handler is also wired to BackgroundWorker1. It runs alongside
-    ''' BackgroundWorker1_RunWorkerCompleted when the DALTERIA import ends and ticks cbSIPE then as
-    ''' well.
+    ''' Ticks cbSIPE when the SIPE import ends; BackgroundWorker1_RunWorkerCompleted handles the
+    ''' DALTERIA import.
     ''' </summary>
-    Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted, BackgroundWorker1.RunWorkerCompleted
+    Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
         ' DoWork catches its own exceptions, so a failed import arrives here as not cancelled.
         If e.Cancelled Then
             MsgBox("Cancelado")
