@@ -15,7 +15,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Public Visible As Boolean
         Public DisplayAlerts As Boolean = True
         Public SheetsInNewWorkbook As Integer = 1
-        Private ReadOnly books As New Workbooks(Me)
+        Private ReadOnly books As New Workbooks()
 
         Public ReadOnly Property Workbooks() As Workbooks
             Get
@@ -60,12 +60,10 @@ Namespace Global.Microsoft.Office.Interop.Excel
     End Class
 
     Public Class Workbooks
-        Private ReadOnly app As Application
         Private ReadOnly books As New List(Of Workbook)
         Friend Active As Workbook
 
-        Friend Sub New(ByVal app As Application)
-            Me.app = app
+        Friend Sub New()
         End Sub
 
         Public Function Add() As Workbook

@@ -77,22 +77,24 @@ Namespace Global.System.Data.OleDb
         ''' </summary>
         Private Function Build() As SqliteCommand
             Dim cmd As SqliteCommand = Connection.Connection.CreateCommand()
-            cmd.CommandText = CommandText
-            If CommandType = CommandType.StoredProcedure Then
-                cmd.CommandText = "SELECT SQL FROM SavedQueries WHERE Name = @Name"
-                cmd.Parameters.AddWithValue("@Name", CommandText)
-                Dim saved As Object = cmd.ExecuteScalar()
-                If saved Is Nothing Then
-                    Throw New InvalidOperationException("The Microsoft Jet database engine cannot find the input table or query '" & CommandText & "'.")
-                End If
-                cmd = Connection.Connection.CreateCommand()
-                cmd.CommandText = CStr(saved)
-            End If
+            cmd.CommandText = If(CommandType = CommandType.StoredProcedure, SavedQuery(), CommandText)
             Dim markers As MatchCollection = Regex.Matches(cmd.CommandText, "@\w+")
             For i As Integer = 0 To markers.Count - 1
                 cmd.Parameters.AddWithValue(markers(i).Value, Parameters(i).Value)
             Next
             Return cmd
+        End Function
+
+        Private Function SavedQuery() As String
+            Using lookup As SqliteCommand = Connection.Connection.CreateCommand()
+                lookup.CommandText = "SELECT SQL FROM SavedQueries WHERE Name = @Name"
+                lookup.Parameters.AddWithValue("@Name", CommandText)
+                Dim saved As Object = lookup.ExecuteScalar()
+                If saved Is Nothing Then
+                    Throw New InvalidOperationException("The Microsoft Jet database engine cannot find the input table or query '" & CommandText & "'.")
+                End If
+                Return CStr(saved)
+            End Using
         End Function
 
         Public Function ExecuteNonQuery() As Integer
