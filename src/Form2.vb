@@ -353,9 +353,9 @@ Public Class Form2
             Dim dSipexx As New DataSet
 
             dSipexx = Convert4(Me.txtSelectedFile.Text, ",")
-            ' The table holds one more row than the file has data lines when the file ends in a
-            ' line break. With a header and 100 data lines the table has 101 rows, and this label
-            ' shows 100.
+            ' The table holds one more row than the file has data lines, the empty one after the
+            ' last line break. With a header and 100 data lines the table has 101 rows, and this
+            ' label shows 100.
             lblMessage2.Text = "Total de registros: " & dSipexx.Tables(0).Rows.Count - 1
 
             DataGridView1.DataSource = dSipexx.Tables(0)
@@ -430,9 +430,10 @@ Public Class Form2
 
         ' Lee todas las filas ...
         all = reader.ReadToEnd()
+        If all <> "" And Not all.EndsWith(vbLf) Then all &= vbLf
         ' Lines are split on line feed only. With CRLF line ends, each row's last field keeps its
-        ' carriage return. A file ending in a line break leaves one empty element, which becomes a
-        ' final row holding "0".
+        ' carriage return. The data always ends in a line break, which leaves one empty element that
+        ' becomes a final row holding "0".
         rows = all.Split(vbLf.ToCharArray())
         ReDim rows2(0)
         Dim i As Integer = 0

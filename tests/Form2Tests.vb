@@ -80,6 +80,12 @@ Public Class Form2Tests
             Assert.Equal(900.5D, rows(1)("Sueldo"))
             Assert.Equal(17D, rows(1)("Viaticos"))
             Assert.Equal(0D, rows(1)("Gratificaciones"))
+            ' A file whose last row has no line break after it keeps that row too.
+            form.txtSelectedFile.Text = Path.Combine(d.Folder, "sin_salto.csv")
+            File.WriteAllText(form.txtSelectedFile.Text, String.Join(vbLf, SipeHeader, Sipe("8-7-7", "Ruiz", "300"), Sipe("8-8-8", "Soto", "400")))
+            d.Click(form.cmdImportarSIPE)
+            d.WaitFor(Function() form.cbSIPE.Checked)
+            Assert.Equal({"8-7-7", "8-8-8"}, New DataAccess().SIPE_Select().Tables(0).Rows.Cast(Of DataRow)().Select(Function(r) r("IdPersona")))
         End Using
     End Sub
 
