@@ -70,7 +70,7 @@ Public Class DataAccess
 
     ''' <summary>
     ''' Returns every row of the saved query Diferencias_DALTERIA_VS_SIPE as a one-table DataSet.
-    ''' There is no Try here, so an error while opening or reading reaches the caller.
+    ''' An error while opening or reading reaches the caller, and a failed read still closes conn.
     ''' </summary>
     Public Function Diferencias_DALTERIA_VS_SIPE() As DataSet
         Diferencias_DALTERIA_VS_SIPE = Nothing
@@ -79,11 +79,14 @@ Public Class DataAccess
         ' Open the connection and execute the reader
         Dim reader As OleDbDataReader
         conn.Open()
-        reader = cmd.ExecuteReader()
-        ' Convert Reader to Dataset
-        Diferencias_DALTERIA_VS_SIPE = ConvertDataReaderToDataSet(reader)
-        ' ** IMPORTANT ** Remember to close the connection in code
-        conn.Close()
+        Try
+            reader = cmd.ExecuteReader()
+            ' Convert Reader to Dataset
+            Diferencias_DALTERIA_VS_SIPE = ConvertDataReaderToDataSet(reader)
+        Finally
+            ' ** IMPORTANT ** Remember to close the connection in code
+            conn.Close()
+        End Try
     End Function
 
 
@@ -95,11 +98,14 @@ Public Class DataAccess
         ' Open the connection and execute the reader
         Dim reader As OleDbDataReader
         conn.Open()
-        reader = cmd.ExecuteReader()
-        ' Convert Reader to Dataset
-        SIPE_NoCoincidentesDALTERIA = ConvertDataReaderToDataSet(reader)
-        ' ** IMPORTANT ** Remember to close the connection in code
-        conn.Close()
+        Try
+            reader = cmd.ExecuteReader()
+            ' Convert Reader to Dataset
+            SIPE_NoCoincidentesDALTERIA = ConvertDataReaderToDataSet(reader)
+        Finally
+            ' ** IMPORTANT ** Remember to close the connection in code
+            conn.Close()
+        End Try
     End Function
 
     Public Function DALTERIA_NoCoincidentesSIPE() As DataSet
@@ -111,11 +117,14 @@ Public Class DataAccess
         ' Open the connection and execute the reader
         Dim reader As OleDbDataReader
         conn.Open()
-        reader = cmd.ExecuteReader()
-        ' Convert Reader to Dataset
-        DALTERIA_NoCoincidentesSIPE = ConvertDataReaderToDataSet(reader)
-        ' ** IMPORTANT ** Remember to close the connection in code
-        conn.Close()
+        Try
+            reader = cmd.ExecuteReader()
+            ' Convert Reader to Dataset
+            DALTERIA_NoCoincidentesSIPE = ConvertDataReaderToDataSet(reader)
+        Finally
+            ' ** IMPORTANT ** Remember to close the connection in code
+            conn.Close()
+        End Try
     End Function
 
     'DALTERIA_TEMP_ADD
@@ -337,11 +346,14 @@ Public Class DataAccess
         ' Open the connection and execute the reader
         Dim reader As OleDbDataReader
         conn.Open()
-        reader = cmd.ExecuteReader()
-        ' Convert Reader to Dataset
-        SIPE_Select = ConvertDataReaderToDataSet(reader)
-        ' ** IMPORTANT ** Remember to close the connection in code
-        conn.Close()
+        Try
+            reader = cmd.ExecuteReader()
+            ' Convert Reader to Dataset
+            SIPE_Select = ConvertDataReaderToDataSet(reader)
+        Finally
+            ' ** IMPORTANT ** Remember to close the connection in code
+            conn.Close()
+        End Try
 
     End Function
 
