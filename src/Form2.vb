@@ -313,6 +313,7 @@ Public Class Form2
            
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            e.Cancel = True
         End Try
     End Sub
 
@@ -591,6 +592,7 @@ Public Class Form2
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+            e.Cancel = True
         End Try
     End Sub
 
@@ -607,7 +609,8 @@ Public Class Form2
     ''' DALTERIA import.
     ''' </summary>
     Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
-        ' DoWork catches its own exceptions, so a failed import arrives here as not cancelled.
+        ' DoWork catches its own exceptions and marks the import cancelled, so a failed import
+        ' leaves the box unticked.
         If e.Cancelled Then
             MsgBox("Cancelado")
         Else
