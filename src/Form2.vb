@@ -102,9 +102,10 @@ Public Class Form2
     Sub CargaConfiguracionXML()
         Dim thisXmlSerializer As XmlSerializer = New XmlSerializer(GetType(Configuracion))
         Dim ObjConfig As Configuracion
+        Dim thisStreamReader As StreamReader = Nothing
         Try
             ' A missing or unreadable Config.xml shows the exception and leaves txtPath unchanged.
-            Dim thisStreamReader As StreamReader = New StreamReader(Application.StartupPath & "\Config\Config.xml")
+            thisStreamReader = New StreamReader(Application.StartupPath & "\Config\Config.xml")
             ObjConfig = CType(thisXmlSerializer.Deserialize(thisStreamReader), Configuracion)
             thisStreamReader.Close()
             '-----------------
@@ -113,6 +114,7 @@ Public Class Form2
         Catch ex As Exception
             MsgBox(ex.ToString)
         Finally
+            If Not thisStreamReader Is Nothing Then thisStreamReader.Close()
             ObjConfig = Nothing
         End Try
     End Sub
@@ -241,8 +243,8 @@ Public Class Form2
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
-            txtFile.Close()
-            Parser.Close()
+            If Not txtFile Is Nothing Then txtFile.Close()
+            If Not Parser Is Nothing Then Parser.Close()
 
         End Try
 
@@ -431,6 +433,7 @@ Public Class Form2
 
         ' Lee todas las filas ...
         all = reader.ReadToEnd()
+        reader.Close()
         If all <> "" And Not all.EndsWith(vbLf) Then all &= vbLf
         ' Lines are split on line feed only. With CRLF line ends, each row's last field keeps its
         ' carriage return. The data always ends in a line break, which leaves one empty element that
