@@ -942,6 +942,7 @@ Public Class Form2
                     TxtArrStr = TxtFld.ReadFields()
                     Dim r As DataRow
                     r = DalteriaTable.NewRow
+                    colNum = 0
                     For Each curField As String In TxtArrStr
                         Sline = curField
 
@@ -988,6 +989,7 @@ Public Class Form2
                                 r("CodPasaporte") = Sline
                         End Select
                     Next
+                    DalteriaTable.Rows.Add(r)
                 Catch ex As Microsoft.VisualBasic.FileIO.MalformedLineException
                     MsgBox("Linea " & ex.Message)
                 End Try
@@ -996,7 +998,7 @@ Public Class Form2
             Loop
         Loop
 
-        ds.Tables("TableName").Rows.Add(TxtArrStr)
+        ds.Tables.Add(DalteriaTable)
 
         Return ds
     End Function
