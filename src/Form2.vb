@@ -1039,9 +1039,8 @@ Public Class Form2
         ' Lee todas las filas ...
         all = reader.ReadToEnd()
         Dim delimiter1 As String = vbCrLf
-        ' A String converted to Char keeps only its first character. Rows are therefore split on
-        ' carriage return alone, and every row after the first starts with the line feed.
-        rows = all.Split(New Char() {delimiter1})
+        ' Rows are split on the whole CRLF pair.
+        rows = all.Split(New String() {delimiter1}, StringSplitOptions.None)
         For Each row As String In rows
             ' Llena de datos el renglon ...
             Dim temp2 As String = """"
@@ -1051,8 +1050,8 @@ Public Class Form2
             Dim iCantCommillas As Double = 0
             Dim newVal() As String
             If newrow.Length > 1 Then
-                ReDim newVal(iColumnsQty)
-                For p = 0 To iColumnsQty
+                ReDim newVal(iColumnsQty - 1)
+                For p = 0 To iColumnsQty - 1
                     Dim temp As Integer
                     temp = InStr(1, newrow(p), temp2, CompareMethod.Binary)
                     ' A field holding a quote is joined to the next field with a comma, and both
@@ -1090,8 +1089,8 @@ Public Class Form2
                     End If
                     iTempPosition += 1
                 Next
+                ds.Tables(TableName).Rows.Add(newVal)
             End If
-            ds.Tables(TableName).Rows.Add(newVal)
 
         Next
 
