@@ -13,7 +13,7 @@ Public Class Form2
     Friend StrArg As String
     Friend RetVal As Boolean
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The configuration loads first because CargarListaArchivos lists the folder held in
         ' txtPath.
         CargaConfiguracionXML()

@@ -32,7 +32,7 @@ Public Class PruebasAccess
         Dim oSheet As Excel.Worksheet
         Dim oRange As Excel.Range
 
-        Dim Aaverage As Double
+        Dim Average As Double
         Dim dblCVal As Double
         Dim dblFVal As Double
         Dim InpVal As Double
@@ -82,11 +82,11 @@ Public Class PruebasAccess
 
         ' RowX is 11 after the loop, so this averages the Celsius column: (0+5+…+50)/11 = 275/11 =
         ' 25.
-        Aaverage = InpVal / RowX
+        Average = InpVal / RowX
 
         ' Rows 12 and 13 stay blank between the table and the result.
         oSheet.Cells(14, 1) = "Average C"
-        oSheet.Cells(15, 1) = Aaverage
+        oSheet.Cells(15, 1) = Average
 
 
         'Close the workbook.
