@@ -143,7 +143,7 @@ Public Class DataAccess
         Catch ex As Exception
             ' The error is only shown to the user; the caller gets no exception and cannot tell
             ' that the saved query failed.
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             ' Closing a connection that is already closed has no effect, so this runs whether Open
             ' or the query failed. It leaves conn closed for the next call's Open.
             conn.Close()
@@ -164,7 +164,7 @@ Public Class DataAccess
             cmd.ExecuteNonQuery()
             conn.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             conn.Close()
         End Try
 
@@ -186,7 +186,7 @@ Public Class DataAccess
             cmd.ExecuteNonQuery()
             conn.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             conn.Close()
         End Try
 
@@ -300,7 +300,7 @@ Public Class DataAccess
             cmd.ExecuteNonQuery()
             conn.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             conn.Close()
         End Try
 
@@ -323,7 +323,7 @@ Public Class DataAccess
             cmd.ExecuteNonQuery()
             conn.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             conn.Close()
         End Try
 
@@ -373,7 +373,7 @@ Public Class DataAccess
             cmd.ExecuteNonQuery()
             conn2.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             conn2.Close()
         End Try
 
@@ -505,7 +505,7 @@ Public Class DataAccess
             cmd.ExecuteNonQuery()
             conn2.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             conn2.Close()
         End Try
 

@@ -79,15 +79,13 @@ Public Class Form2
     End Sub
 
     Sub GuardarConfiguarcionxml(ByVal Path As String)
-        Dim PathX As String = Path
-        Dim settings As XmlWriterSettings = New XmlWriterSettings()
         Dim thisXmlSerializer As XmlSerializer = New XmlSerializer(GetType(Configuracion))
         ' The writer opens before the Try, so a missing Config folder throws to the caller instead
         ' of reaching the message box below.
         Dim thisStreamWriter As StreamWriter = New StreamWriter(Application.StartupPath & "\Config\Config.xml")
         Dim ObjSaveConfig As Configuracion = New Configuracion
         Try
-            ObjSaveConfig.Path = PathX
+            ObjSaveConfig.Path = Path
             thisXmlSerializer.Serialize(thisStreamWriter, ObjSaveConfig)
             thisStreamWriter.Close()
             MsgBox("Se ha guardado la configuración", MsgBoxStyle.Information)
@@ -457,8 +455,6 @@ Public Class Form2
                 Dim strbeforequote As String
                 Dim strafterquote As String
                 Dim lenstr As Integer
-                Dim newstring As String
-                Dim possition As String
                 Dim filtro As Double
 
 
@@ -466,22 +462,19 @@ Public Class Form2
                 ' until the row holds no quote.
                 Do While VerificarComillas(r) = True
                     ubication = InStr(1, r, query, CompareMethod.Binary)
-                    ubication = InStr(1, r, query, CompareMethod.Binary)
                     ' A quote with no partner gives ubication2 = 0 and a negative length.
                     ' Substring then throws out of Convert4, and the import ends at the Catch in
                     ' cmdImportarSIPE.
                     ubication2 = InStr(ubication + 1, r, query, CompareMethod.Binary)
                     lenquote = ubication2 - ubication - 1
-                    possition = r
                     ' The text between the first pair of quotes is converted to a Double using the
                     ' current culture, so a quoted value has to be numeric. With a comma group
                     ' separator, A,"1,234.50",B becomes A,1234.5,B, and the inner comma no longer
                     ' splits the field.
-                    filtro = possition.Substring(ubication, lenquote)
-                    lenstr = possition.Length
-                    strbeforequote = Microsoft.VisualBasic.Left(possition, ubication - 1)
-                    strafterquote = Microsoft.VisualBasic.Right(possition, lenstr - ubication2)
-                    newstring = possition.Remove(ubication - 1, 1)
+                    filtro = r.Substring(ubication, lenquote)
+                    lenstr = r.Length
+                    strbeforequote = Microsoft.VisualBasic.Left(r, ubication - 1)
+                    strafterquote = Microsoft.VisualBasic.Right(r, lenstr - ubication2)
                     r = strbeforequote & CStr(filtro) & strafterquote
                     strClean = r
                 Loop
@@ -757,12 +750,8 @@ Public Class Form2
 
     Public Sub ExportXLS()
 
-        Dim sqlstr As New stringBuilder
         Dim ds As New DataSet
         ds = da.SIPE_Select()
-
-        Dim dt As New DataTable
-        dt = ds.Tables(0)
 
         Dim xlapp As Object
         xlapp = CreateObject("Excel.Application")

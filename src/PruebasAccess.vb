@@ -38,7 +38,6 @@ Public Class PruebasAccess
         Dim InpVal As Double
         Dim RowX As Int32
         Dim Count As Int32 = 0
-        Dim boolAreEqual As Boolean = False
 
         'Start Excel and get Application object.
 
