@@ -105,7 +105,6 @@ Public Class Form2
             ' A missing or unreadable Config.xml shows the exception and leaves txtPath unchanged.
             thisStreamReader = New StreamReader(Application.StartupPath & "\Config\Config.xml")
             ObjConfig = CType(thisXmlSerializer.Deserialize(thisStreamReader), Configuracion)
-            thisStreamReader.Close()
             '-----------------
             txtPath.Text = ObjConfig.Path
             '--------------
